@@ -1,0 +1,15 @@
+Public Class StartTests
+
+    <Fact>
+    Public Sub NewFormOpensWithTitleQuestionDisabledAndTopicsShown()
+        Using f As New Form1()
+            f.Show()
+            Assert.Equal("Equations Bingo", f.Text)
+            Assert.False(f.btnNext.Enabled)
+            Assert.True(f.chkEquations.Visible)
+            Assert.True(f.chkSubstitute.Visible)
+            Assert.True(f.chkPercentage.Visible)
+        End Using
+    End Sub
+
+End Class
