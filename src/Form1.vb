@@ -155,6 +155,8 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' Seeds Rnd from the clock, so each run calls its answers in another order.
+        Randomize()
     End Sub
 
     'Form overrides dispose to clean up the component list.
