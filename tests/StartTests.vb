@@ -2,8 +2,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub NewFormOpensWithTitleQuestionDisabledAndTopicsShown()
-        Using f As New Form1()
-            f.Show()
+        Using f = Opened()
             Assert.Equal("Equations Bingo", f.Text)
             Assert.False(f.btnNext.Enabled)
             Assert.True(f.chkEquations.Visible)
