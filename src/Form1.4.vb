@@ -12,12 +12,13 @@ Partial Public Class Form1
         ' are hidden it stays off until it is ticked again.
         chkAuto.Checked = False
         ' The caption is read here before it is flipped below, so "Show Answers" means the answers
-        ' are about to appear. Next and auto-advance stay disabled for as long as they are shown.
+        ' are about to appear. Next and auto-advance stay disabled for as long as they are shown,
+        ' and Next comes back only once a topic has been picked.
         If btnShowAnswers.Text = "Show Answers" Then
             btnNext.Enabled = False
             chkAuto.Enabled = False
         Else
-            btnNext.Enabled = True
+            btnNext.Enabled = chkSubstitute.Checked Or chkEquations.Checked Or chkPercentage.Checked
             chkAuto.Enabled = True
         End If
 

@@ -52,4 +52,14 @@ Public Class AnswersTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ShowAndHideBeforeATopicIsPickedLeaveQuestionDisabled()
+        Using f = Opened()
+            f.btnShowAnswers.PerformClick()
+            f.btnShowAnswers.PerformClick()
+            ' With no topic, a click on Question would draw forever.
+            Assert.False(f.btnNext.Enabled)
+        End Using
+    End Sub
+
 End Class
