@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Label21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbltwo7.Click
+    Private Sub lbltwo7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbltwo7.Click
 
     End Sub
 
@@ -67,7 +67,7 @@ Partial Public Class Form1
 
 
 
-    Private Sub VScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles ScrTime.Scroll
+    Private Sub ScrTime_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles ScrTime.Scroll
         ' Because the label holds the count, scrolling also restarts any running countdown at the
         ' new value.
         lblTime.Text = Format(ScrTime.Value, "")

@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Asks the user to confirm before quitting. Any answer other than Yes leaves the game running
     ''' unchanged.
     ''' </summary>
-    Private Sub lblEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblEnd.Click
+    Private Sub lblEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnd.Click
         ' End stops the process at once. It does not raise the form's FormClosing or FormClosed
         ' events, and it skips Dispose and any pending Finally blocks. Code placed in those events
         ' will not run on this path, so cleanup needed at exit has to happen before this line, or

@@ -7,7 +7,7 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.lblEnd = New System.Windows.Forms.Button()
+        Me.btnEnd = New System.Windows.Forms.Button()
         Me.btnNext = New System.Windows.Forms.Button()
         Me.lblQuestion1 = New System.Windows.Forms.Label()
         Me.lbl01 = New System.Windows.Forms.Label()
@@ -108,15 +108,15 @@ Partial Class Form1
         Me.chkPercentage = New System.Windows.Forms.CheckBox()
         Me.SuspendLayout()
         '
-        'lblEnd
+        'btnEnd
         '
-        Me.lblEnd.Font = New System.Drawing.Font("Comic Sans MS", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblEnd.Location = New System.Drawing.Point(844, 667)
-        Me.lblEnd.Name = "lblEnd"
-        Me.lblEnd.Size = New System.Drawing.Size(122, 54)
-        Me.lblEnd.TabIndex = 3
-        Me.lblEnd.Text = "Stop"
-        Me.lblEnd.UseVisualStyleBackColor = True
+        Me.btnEnd.Font = New System.Drawing.Font("Comic Sans MS", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnEnd.Location = New System.Drawing.Point(844, 667)
+        Me.btnEnd.Name = "btnEnd"
+        Me.btnEnd.Size = New System.Drawing.Size(122, 54)
+        Me.btnEnd.TabIndex = 3
+        Me.btnEnd.Text = "Stop"
+        Me.btnEnd.UseVisualStyleBackColor = True
         '
         'btnNext
         '
@@ -1451,7 +1451,7 @@ Partial Class Form1
         Me.Controls.Add(Me.lbl01)
         Me.Controls.Add(Me.lblQuestion1)
         Me.Controls.Add(Me.btnNext)
-        Me.Controls.Add(Me.lblEnd)
+        Me.Controls.Add(Me.btnEnd)
         Me.Controls.Add(Me.lblx1)
         Me.ForeColor = System.Drawing.Color.Black
         Me.Name = "Form1"

@@ -5,11 +5,7 @@ Partial Public Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Declared as a Button, not a Label, so it has button behaviour such as Click and the
-    ''' default-button role.
-    ''' </summary>
-    Friend WithEvents lblEnd As System.Windows.Forms.Button
+    Friend WithEvents btnEnd As System.Windows.Forms.Button
     Friend WithEvents btnNext As System.Windows.Forms.Button
     ''' <summary>
     ''' With WithEvents, assigning a new control to a field moves any Handles-clause handlers onto

@@ -18,7 +18,7 @@ Public Class StopTests
                         box.Controls.OfType(Of Button)().Single(Function(b) b.Text = "No").PerformClick()
                     End Sub
                 answerer.Start()
-                f.lblEnd.PerformClick()
+                f.btnEnd.PerformClick()
             End Using
 
             Assert.Equal("End of program: Yes No", asked)
