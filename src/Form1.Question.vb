@@ -2,8 +2,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
-        Dim RandomCruve As Single
-
         ' The mode checks run in this order, so when several boxes are ticked the last one wins:
         ' percentage over equations over substitute. If none is ticked, z keeps the value it held
         ' before.
@@ -80,7 +78,6 @@ Again:
 
             End If
 
-new2:
             'substitute ax+b
             If z = 1 And R = 1 And chk1.Checked = True Then
                 ' w is the x to substitute, found by inverting the expression so that it evaluates
@@ -98,8 +95,7 @@ new2:
             If z = 2 And R = 1 And chk1.Checked = True Then
                 ' An even split between the plus and minus forms. In every equation form, y is
                 ' built from the answer, so the answer solves the equation.
-                RandomCruve = Rnd()
-                If RandomCruve < 0.5 Then
+                If Rnd() < 0.5 Then
                     y = x + A
                     Question = "x + " & Format(A, "") & " = " & Format(y, "")
                 Else
@@ -133,8 +129,6 @@ new2:
 
             End If
 
-GotForX:
-
             'substitute  x/a- b
             If z = 1 And R = 2 And chk2.Checked = True Then
                 ' This inverts A(w + B) = answer. For example, 12 with A = 2 and B = 1 gives w =
@@ -150,8 +144,7 @@ GotForX:
 
             'for equations x = y/a X = ay
             If z = 2 And R = 2 And chk2.Checked = True Then
-                RandomCruve = Rnd()
-                If RandomCruve < 0.5 Then
+                If Rnd() < 0.5 Then
                     y = x / A
                     ' This accepts y with at most one decimal place. For example, 9 with A = 2
                     ' gives 4.5. The question is set even on a reject, but it is rebuilt on the
@@ -165,7 +158,6 @@ GotForX:
                     Question = Format(A, "") & "x = " & Format(y, "")
                     Success = 1
                 End If
-new3a:
             End If
 
             If z = 3 And R = 2 And chk2.Checked = True Then
@@ -186,8 +178,7 @@ new3a:
             End If
 
             If z = 2 And R = 3 And chk3.Checked = True Then
-                RandomCruve = Rnd()
-                If RandomCruve < 0.5 Then
+                If Rnd() < 0.5 Then
                     y = A * x + B
                     Question = Format(A, "") & "x + " & Format(B, "") & " = " & Format(y, "")
                 Else
@@ -195,7 +186,6 @@ new3a:
                     Question = Format(A, "") & "x - " & Format(B, "") & " = " & Format(y, "")
                 End If
                 Success = 1
-new3b:
             End If
 
             'percentage 20% to 90% except 50%
@@ -227,8 +217,7 @@ new3b:
             End If
 
             If z = 2 And R = 4 And chk4.Checked = True Then
-                RandomCruve = Rnd()
-                If RandomCruve < 0.5 Then
+                If Rnd() < 0.5 Then
                     y = A * (x + B)
                     Question = Format(A, "") & "(x + " & Format(B, "") & ") = " & Format(y, "")
                 Else
@@ -237,7 +226,6 @@ new3b:
                 End If
 
                 Success = 1
-new4b:
             End If
 
 
@@ -374,7 +362,6 @@ new4b:
                     Question = Format(A, "") & "x  - " & Format(B, "") & " = " & Format(y, "")
                 End If
                 Success = 1
-new7b:
             End If
 
 
@@ -445,7 +432,6 @@ new7b:
                 y = Int(98 * Rnd()) + 1  'random selection from 1% to 98%  
                 Question = "x increased by " & Format(y, "") & "% = " & Format(x * (1 + (y / 100)), "")
                 Success = 1
-new8b:
             End If
 
             'substitute ax2+bx+c
@@ -478,7 +464,6 @@ new8b:
                     Question = Format(A, "") & "x  - " & Format(B, "") & "x = " & Format(y, "")
                 End If
                 Success = 1
-new9b:
             End If
 
             If z = 3 And R = 9 And chk9.Checked = True Then
@@ -488,7 +473,6 @@ new9b:
                 w = x / (1 - (y / 100))
                 Question = "Decrease " & Format(w, "###0.00") & " by " & Format(y, "") & "%"
                 Success = 1
-new9c:
             End If
 
             'substitute ( (x-b)/a )^(1/3)
@@ -519,7 +503,6 @@ new9c:
                     Question = Format(A, "") & "x  - " & Format(B, "") & " = " & Format(y, "")
                 End If
                 Success = 1
-new10b:
             End If
 
             'percentage 97% 65% etc decreases
@@ -528,7 +511,6 @@ new10b:
                 y = Int(98 * Rnd()) + 1  'random selection from 1% to 98%  
                 Question = "x decreased by " & Format(y, "") & "% = " & Format(x * (1 - (y / 100)), "")
                 Success = 1
-new10c:
             End If
 
 
