@@ -49,11 +49,11 @@ Partial Public Class Form1
         ' there means the answers have just been shown.
         If lbl01.Visible = True Then btnShowAnswers.Text = "Hide Answers" Else btnShowAnswers.Text = "Show Answers"
 
-        ' When z is 1, the answer is written into the question text itself. Each line drops the
+        ' When Topic is 1, the answer is written into the question text itself. Each line drops the
         ' last character of the question, which is expected to be the single placeholder, and
         ' appends the answer. Empty labels are skipped because Mid with a length of -1 would
         ' throw.
-        If z = 1 And btnShowAnswers.Text = "Hide Answers" Then
+        If Topic = 1 And btnShowAnswers.Text = "Hide Answers" Then
             'READ IN VALUES TO COMPARE IN ANS()
             If lblQuestion1.Text <> "" Then lblQuestion1.Text = Mid(lblQuestion1.Text, 1, Len(lblQuestion1.Text) - 1) & Format(Ans(1), "")
             If lblQuestion2.Text <> "" Then lblQuestion2.Text = Mid(lblQuestion2.Text, 1, Len(lblQuestion2.Text) - 1) & Format(Ans(2), "")
@@ -117,8 +117,8 @@ Partial Public Class Form1
         ' number of characters in the answer. For example, "5 + 7 = 12" (10 characters) with Ans
         ' 12 keeps 10 - 1 - 1 = 8 characters, "5 + 7 = ", and then adds "?". This count matches
         ' the text appended above only for whole answers from 0 to 99. The restore also relies on
-        ' z and Ans being the same as when the answers were shown.
-        If z = 1 And btnShowAnswers.Text = "Show Answers" Then
+        ' Topic and Ans being the same as when the answers were shown.
+        If Topic = 1 And btnShowAnswers.Text = "Show Answers" Then
             'RESTORE ORIGINAL VALUES
             If lblQuestion1.Text <> "" Then lblQuestion1.Text = Mid(lblQuestion1.Text, 1, Len(lblQuestion1.Text) - Int(Ans(1) / 10) - 1) & "?"
             If lblQuestion2.Text <> "" Then lblQuestion2.Text = Mid(lblQuestion2.Text, 1, Len(lblQuestion2.Text) - Int(Ans(2) / 10) - 1) & "?"
@@ -177,10 +177,10 @@ Partial Public Class Form1
             lbltwo18.ForeColor = Color.Yellow
         End If
 
-        ' When z is 2 or more, the question text is left alone, and each answer goes into its own
-        ' lblx label, which is made visible and red. The question labels are not recoloured in
+        ' When Topic is 2 or more, the question text is left alone, and each answer goes into its
+        ' own lblx label, which is made visible and red. The question labels are not recoloured in
         ' this mode.
-        If z >= 2 And btnShowAnswers.Text = "Hide Answers" Then
+        If Topic >= 2 And btnShowAnswers.Text = "Hide Answers" Then
             'READ IN VALUES TO COMPARE IN ANS()
             lblx1.Text = Format(Ans(1), "")
             lblx2.Text = Format(Ans(2), "")
@@ -240,7 +240,7 @@ Partial Public Class Form1
 
         ' Hiding only makes the lblx labels invisible. Their text is left as it was, and it is
         ' overwritten the next time the answers are shown.
-        If z >= 2 And btnShowAnswers.Text = "Show Answers" Then
+        If Topic >= 2 And btnShowAnswers.Text = "Show Answers" Then
             'RESTORE ORIGINAL VALUES
             lblx1.Visible = False
             lblx2.Visible = False

@@ -3,18 +3,18 @@ Partial Public Class Form1
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         ' The mode checks run in this order, so when several boxes are ticked the last one wins:
-        ' percentage over equations over substitute. If none is ticked, z keeps the value it held
-        ' before.
+        ' percentage over equations over substitute. If none is ticked, Topic keeps the value it
+        ' held before.
         If chkSubstitute.Checked = True Then
-            z = 1
+            Topic = 1
         End If
 
         If chkEquations.Checked = True Then
-            z = 2
+            Topic = 2
         End If
 
         If chkPercentage.Checked = True Then
-            z = 3
+            Topic = 3
         End If
 
         ' The timer runs only while fewer than 18 answers have been called.
@@ -30,7 +30,7 @@ Partial Public Class Form1
         ShowPower = 0
 
         ' Once 18 answers have been called, the rest of the handler is skipped, so a click only
-        ' updates z and the time label.
+        ' updates Topic and the time label.
         If count < 18 Then
 
 ' Retry point. Each pass draws a new answer, form and coefficients until one form builds a valid
@@ -50,13 +50,13 @@ Again:
 
 
 
-            ' x is the answer to call, from 1 to 18. L(x) = 1 marks an answer already called, so
-            ' drawing repeats until an unused one turns up.
+            ' x is the answer to call, from 1 to 18. Called(x) = 1 marks an answer already called,
+            ' so drawing repeats until an unused one turns up.
             x = Int(18 * Rnd()) + 1
-            If L(x) = 1 Then GoTo Again
-            ' R picks one of ten question forms. A form counts only when its matching chkR box is
-            ' ticked, otherwise Success stays 0 and the loop retries.
-            R = Int(10 * Rnd()) + 1  'random selection from 1 to 10  
+            If Called(x) = 1 Then GoTo Again
+            ' FormNumber picks one of ten question forms. A form counts only when the chk box of
+            ' its number is ticked, otherwise Success stays 0 and the loop retries.
+            FormNumber = Int(10 * Rnd()) + 1  'random selection from 1 to 10  
             Success = 0
 
             ' A to D fall in 2 to 9. They are never zero, so dividing by them below is always
@@ -69,7 +69,7 @@ Again:
             ' MinSize is the lower bound on the substituted value w and is used only by the
             ' substitute forms. With negatives disallowed, w must be above 0, so zero is rejected
             ' as well.
-            If z = 1 Then
+            If Topic = 1 Then
                 If chkAllowNegative.Checked = True Then
                     MinSize = -1000000
                 Else
@@ -79,7 +79,7 @@ Again:
             End If
 
             'substitute ax+b
-            If z = 1 And R = 1 And chk1.Checked = True Then
+            If Topic = 1 And FormNumber = 1 And chk1.Checked = True Then
                 ' w is the x to substitute, found by inverting the expression so that it evaluates
                 ' to the answer. For example, answer 11 with A = 3 and B = 2 gives w = 3, and 3*3
                 ' + 2 = 11.
@@ -92,7 +92,7 @@ Again:
             End If
 
             'equation x = y + a, x = y - a
-            If z = 2 And R = 1 And chk1.Checked = True Then
+            If Topic = 2 And FormNumber = 1 And chk1.Checked = True Then
                 ' An even split between the plus and minus forms. In every equation form, y is
                 ' built from the answer, so the answer solves the equation.
                 If Rnd() < 0.5 Then
@@ -107,7 +107,7 @@ Again:
             End If
 
             'percentage 50 25 75 x 2 4 4/3
-            If z = 3 And R = 1 And chk1.Checked = True Then
+            If Topic = 3 And FormNumber = 1 And chk1.Checked = True Then
                 ' Rnd is drawn again on the ElseIf, so the split is about 30% for 50%, 35% for 25%
                 ' and 35% for 75%.
                 If Rnd() < 0.3 Then
@@ -130,7 +130,7 @@ Again:
             End If
 
             'substitute  x/a- b
-            If z = 1 And R = 2 And chk2.Checked = True Then
+            If Topic = 1 And FormNumber = 2 And chk2.Checked = True Then
                 ' This inverts A(w + B) = answer. For example, 12 with A = 2 and B = 1 gives w =
                 ' 5.
                 w = (x / A) - B
@@ -143,7 +143,7 @@ Again:
             End If
 
             'for equations x = y/a X = ay
-            If z = 2 And R = 2 And chk2.Checked = True Then
+            If Topic = 2 And FormNumber = 2 And chk2.Checked = True Then
                 If Rnd() < 0.5 Then
                     y = x / A
                     ' This accepts y with at most one decimal place. For example, 9 with A = 2
@@ -160,14 +160,14 @@ Again:
                 End If
             End If
 
-            If z = 3 And R = 2 And chk2.Checked = True Then
+            If Topic = 3 And FormNumber = 2 And chk2.Checked = True Then
                 ' 10% of ten times the answer always comes out whole, so this form never fails.
                 Question = "10% of " & Format(10 * x, "")
                 Success = 1
             End If
 
             'substitute  (x+ b)/a
-            If z = 1 And R = 3 And chk3.Checked = True Then
+            If Topic = 1 And FormNumber = 3 And chk3.Checked = True Then
                 ' This inverts Aw - B = answer.
                 w = (x + B) / A
                 If ((w = Int(w)) And (w > MinSize)) Then
@@ -177,7 +177,7 @@ Again:
                 End If
             End If
 
-            If z = 2 And R = 3 And chk3.Checked = True Then
+            If Topic = 2 And FormNumber = 3 And chk3.Checked = True Then
                 If Rnd() < 0.5 Then
                     y = A * x + B
                     Question = Format(A, "") & "x + " & Format(B, "") & " = " & Format(y, "")
@@ -189,7 +189,7 @@ Again:
             End If
 
             'percentage 20% to 90% except 50%
-            If z = 3 And R = 3 And chk3.Checked = True Then
+            If Topic = 3 And FormNumber = 3 And chk3.Checked = True Then
                 ' This gives 20 to 90 in steps of 10.
                 y = 10 * Int(8 * Rnd() + 2) 'random selection from 20% to 90% in 10% intervals  
                 ' 50% is left out because form 1 already covers it.
@@ -206,7 +206,7 @@ Again:
             End If
 
             'substitute  x/a+ b
-            If z = 1 And R = 4 And chk4.Checked = True Then
+            If Topic = 1 And FormNumber = 4 And chk4.Checked = True Then
                 ' This inverts A(w - B) = answer.
                 w = (x / A) + B
                 If ((w = Int(w)) And (w > MinSize)) Then
@@ -216,7 +216,7 @@ Again:
                 End If
             End If
 
-            If z = 2 And R = 4 And chk4.Checked = True Then
+            If Topic = 2 And FormNumber = 4 And chk4.Checked = True Then
                 If Rnd() < 0.5 Then
                     y = A * (x + B)
                     Question = Format(A, "") & "(x + " & Format(B, "") & ") = " & Format(y, "")
@@ -230,7 +230,7 @@ Again:
 
 
             'percentage 97% 65% etc
-            If z = 3 And R = 4 And chk4.Checked = True Then
+            If Topic = 3 And FormNumber = 4 And chk4.Checked = True Then
                 ' This gives 1 to 100. The next check rejects multiples of 10, leaving the less
                 ' round percentages. For example, answer 9 at 75% gives 12.
                 y = Int(100 * Rnd() + 1) 'random selection from 1% to 100%  
@@ -244,7 +244,7 @@ Again:
             End If
 
             'substitute   sqrt(x/a)
-            If z = 1 And R = 5 And chk5.Checked = True Then
+            If Topic = 1 And FormNumber = 5 And chk5.Checked = True Then
                 ' The question shows A times x squared, with the exponent label shown through
                 ' ShowPower. For example, 18 with A = 2 gives w = 3.
                 w = Math.Sqrt(x / A)
@@ -256,7 +256,7 @@ Again:
             End If
 
             'x = a/bx
-            If z = 2 And R = 5 And chk5.Checked = True Then
+            If Topic = 2 And FormNumber = 5 And chk5.Checked = True Then
                 'substitute variables letters
                 y = A / (B * x)
 
@@ -270,7 +270,7 @@ Again:
 
             End If
 
-            If z = 3 And R = 5 And chk5.Checked = True Then
+            If Topic = 3 And FormNumber = 5 And chk5.Checked = True Then
                 If Rnd() < 0.5 Then
                     ' Halving w gives the answer, so w is twice the answer.
                     w = 2 * x
@@ -291,7 +291,7 @@ Again:
             End If
 
             'substitute  (a-x)/b
-            If z = 1 And R = 6 And chk6.Checked = True Then
+            If Topic = 1 And FormNumber = 6 And chk6.Checked = True Then
                 ' This inverts A - Bw = answer.
                 w = (A - x) / B
                 If ((w = Int(w)) And (w > MinSize)) Then
@@ -303,7 +303,7 @@ Again:
             End If
 
             'x = a - bx
-            If z = 2 And R = 6 And chk6.Checked = True Then
+            If Topic = 2 And FormNumber = 6 And chk6.Checked = True Then
                 'substitute variables letters
                 y = A - B * x
 
@@ -312,7 +312,7 @@ Again:
 
             End If
 
-            If z = 3 And R = 6 And chk6.Checked = True Then
+            If Topic = 3 And FormNumber = 6 And chk6.Checked = True Then
                 If Rnd() < 0.5 Then
                     ' Raising w by 50% gives the answer. For example, 12 gives 8.
                     w = x / 1.5
@@ -331,7 +331,7 @@ Again:
             End If
 
             'substitute  (+/-sqrt(b*b+4ax) - b) / 2a 
-            If z = 1 And R = 7 And chk7.Checked = True Then
+            If Topic = 1 And FormNumber = 7 And chk7.Checked = True Then
                 ' Choosing the sign picks either root of the quadratic, so negative substitutions
                 ' can appear when MinSize allows them.
                 If Rnd() < 0.5 Then
@@ -352,7 +352,7 @@ Again:
             End If
 
             'x = ax + b or x = ax - 
-            If z = 2 And R = 7 And chk7.Checked = True Then
+            If Topic = 2 And FormNumber = 7 And chk7.Checked = True Then
                 'substitute variables letters
                 If Rnd() < 0.5 Then
                     y = A * x * x + B
@@ -365,7 +365,7 @@ Again:
             End If
 
 
-            If z = 3 And R = 7 And chk7.Checked = True Then
+            If Topic = 3 And FormNumber = 7 And chk7.Checked = True Then
                 y = Int(98 * Rnd() + 1) 'random selection from 1% to 98%  
                 ' The start value is rarely whole, so it is shown to two decimals. The answer is
                 ' then only approximate, and Success is always set.
@@ -375,7 +375,7 @@ Again:
             End If
 
             'substitute (ax+b)(cx+d)
-            If z = 1 And R = 8 And chk8.Checked = True Then
+            If Topic = 1 And FormNumber = 8 And chk8.Checked = True Then
                 If Rnd() < 0.5 Then
                     PositiveOrNegative = -1
                 Else
@@ -397,7 +397,7 @@ Again:
 
 
             'equation  x =  ax2 + bx + c 
-            If z = 2 And R = 8 And chk8.Checked = True Then
+            If Topic = 2 And FormNumber = 8 And chk8.Checked = True Then
                 'substitute
                 If Rnd() < 0.5 Then
                     If Rnd() < 0.5 Then
@@ -426,7 +426,7 @@ Again:
             End If
 
             'percentage 97% 65% etc increases
-            If z = 3 And R = 8 And chk8.Checked = True Then
+            If Topic = 3 And FormNumber = 8 And chk8.Checked = True Then
                 ' This gives 1 to 98. The pupil works back from the increased value to x. For
                 ' example, 4 increased by 25% is 5.
                 y = Int(98 * Rnd()) + 1  'random selection from 1% to 98%  
@@ -435,7 +435,7 @@ Again:
             End If
 
             'substitute ax2+bx+c
-            If z = 1 And R = 9 And chk9.Checked = True Then
+            If Topic = 1 And FormNumber = 9 And chk9.Checked = True Then
                 If Rnd() < 0.5 Then
                     PositiveOrNegative = -1
                 Else
@@ -454,7 +454,7 @@ Again:
                 End If
             End If
 
-            If z = 2 And R = 9 And chk9.Checked = True Then
+            If Topic = 2 And FormNumber = 9 And chk9.Checked = True Then
                 'substitute variables letters
                 If Rnd() < 0.5 Then
                     y = A * x * x + B * x
@@ -466,7 +466,7 @@ Again:
                 Success = 1
             End If
 
-            If z = 3 And R = 9 And chk9.Checked = True Then
+            If Topic = 3 And FormNumber = 9 And chk9.Checked = True Then
                 y = Int(98 * Rnd() + 1) 'random selection from 1% to 98%  
                 ' The start value that the y% cut brings to the answer. For example, 6 at 25%
                 ' gives 8.00.
@@ -476,7 +476,7 @@ Again:
             End If
 
             'substitute ( (x-b)/a )^(1/3)
-            If z = 1 And R = 10 And chk10.Checked = True Then
+            If Topic = 1 And FormNumber = 10 And chk10.Checked = True Then
                 ' A fractional power of a negative number gives NaN, so the cube root is taken of
                 ' the positive difference and negated. For example, A = 2, B = 3 and answer 1 give
                 ' w = -1, and -2 + 3 = 1.
@@ -492,7 +492,7 @@ Again:
                 End If
             End If
 
-            If z = 2 And R = 10 And chk10.Checked = True Then
+            If Topic = 2 And FormNumber = 10 And chk10.Checked = True Then
                 If Rnd() < 0.5 Then
                     'substitute variables letters
                     y = A * x * x * x + B
@@ -506,7 +506,7 @@ Again:
             End If
 
             'percentage 97% 65% etc decreases
-            If z = 3 And R = 10 And chk10.Checked = True Then
+            If Topic = 3 And FormNumber = 10 And chk10.Checked = True Then
                 ' This gives 1 to 98. For example, 8 decreased by 25% is 6.
                 y = Int(98 * Rnd()) + 1  'random selection from 1% to 98%  
                 Question = "x decreased by " & Format(y, "") & "% = " & Format(x * (1 - (y / 100)), "")
@@ -526,26 +526,26 @@ Again:
 
         ' ShowPower reveals the slot's exponent label for forms whose question text relies on a
         ' raised power of x.
-        If z = 1 And R = 5 Then
+        If Topic = 1 And FormNumber = 5 Then
             ShowPower = 1
         End If
 
-        If z = 2 And R = 8 Then
+        If Topic = 2 And FormNumber = 8 Then
             ShowPower = 1
         End If
 
-        If z = 1 Or z = 2 Then
+        If Topic = 1 Or Topic = 2 Then
 
 
-            If R = 7 Then
+            If FormNumber = 7 Then
                 ShowPower = 1
             End If
-            If R = 9 Then
+            If FormNumber = 9 Then
                 ShowPower = 1
             End If
 
             ' Cubic forms reuse the same exponent label with its text changed to 3.
-            If R = 10 Then
+            If FormNumber = 10 Then
                 ShowPower = 1
                 If count = 1 Then
 
@@ -630,7 +630,7 @@ Again:
         ' Only the slot matching count is filled. Each slot is written once, on the click that
         ' reaches its number.
         If count = 1 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 ' Percentage questions get a font made smaller by PercentageFontChange points,
                 ' which is reset to 0 at the start of every click.
                 CurrentSize = lblQuestion1.Font.SizeInPoints
@@ -641,7 +641,7 @@ Again:
             If ShowPower = 1 Then
                 lbltwo1.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 ' Only substitute questions show the x value to use. Equation and percentage
                 ' questions leave that label hidden.
                 lblx1.Text = "x = " & XValue & ","
@@ -649,7 +649,7 @@ Again:
             End If
         End If
         If count = 2 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion2.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion2.Font = New Font(lblQuestion2.Font.Name, CurrentSize, lblQuestion2.Font.Style)
@@ -658,13 +658,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo2.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx2.Text = "x = " & XValue & ","
                 lblx2.Visible = True
             End If
         End If
         If count = 3 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion3.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion3.Font = New Font(lblQuestion3.Font.Name, CurrentSize, lblQuestion3.Font.Style)
@@ -673,13 +673,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo3.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx3.Text = "x = " & XValue & ","
                 lblx3.Visible = True
             End If
         End If
         If count = 4 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion4.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion4.Font = New Font(lblQuestion4.Font.Name, CurrentSize, lblQuestion4.Font.Style)
@@ -688,13 +688,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo4.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx4.Text = "x = " & XValue & ","
                 lblx4.Visible = True
             End If
         End If
         If count = 5 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion5.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion5.Font = New Font(lblQuestion5.Font.Name, CurrentSize, lblQuestion5.Font.Style)
@@ -703,13 +703,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo5.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx5.Text = "x = " & XValue & ","
                 lblx5.Visible = True
             End If
         End If
         If count = 6 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion6.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion6.Font = New Font(lblQuestion6.Font.Name, CurrentSize, lblQuestion6.Font.Style)
@@ -718,13 +718,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo6.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx6.Text = "x = " & XValue & ","
                 lblx6.Visible = True
             End If
         End If
         If count = 7 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion7.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion7.Font = New Font(lblQuestion7.Font.Name, CurrentSize, lblQuestion7.Font.Style)
@@ -733,13 +733,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo7.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx7.Text = "x = " & XValue & ","
                 lblx7.Visible = True
             End If
         End If
         If count = 8 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion8.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion8.Font = New Font(lblQuestion8.Font.Name, CurrentSize, lblQuestion8.Font.Style)
@@ -748,13 +748,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo8.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx8.Text = "x = " & XValue & ","
                 lblx8.Visible = True
             End If
         End If
         If count = 9 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion9.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion9.Font = New Font(lblQuestion9.Font.Name, CurrentSize, lblQuestion9.Font.Style)
@@ -763,13 +763,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo9.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx9.Text = "x = " & XValue & ","
                 lblx9.Visible = True
             End If
         End If
         If count = 10 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion10.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion10.Font = New Font(lblQuestion10.Font.Name, CurrentSize, lblQuestion10.Font.Style)
@@ -778,13 +778,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo10.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx10.Text = "x = " & XValue & ","
                 lblx10.Visible = True
             End If
         End If
         If count = 11 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion11.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion11.Font = New Font(lblQuestion11.Font.Name, CurrentSize, lblQuestion11.Font.Style)
@@ -793,13 +793,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo11.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx11.Text = "x = " & XValue & ","
                 lblx11.Visible = True
             End If
         End If
         If count = 12 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion12.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion12.Font = New Font(lblQuestion12.Font.Name, CurrentSize, lblQuestion12.Font.Style)
@@ -808,13 +808,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo12.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx12.Text = "x = " & XValue & ","
                 lblx12.Visible = True
             End If
         End If
         If count = 13 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion13.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion13.Font = New Font(lblQuestion13.Font.Name, CurrentSize, lblQuestion13.Font.Style)
@@ -823,13 +823,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo13.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx13.Text = "x = " & XValue & ","
                 lblx13.Visible = True
             End If
         End If
         If count = 14 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion14.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion14.Font = New Font(lblQuestion14.Font.Name, CurrentSize, lblQuestion14.Font.Style)
@@ -838,13 +838,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo14.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx14.Text = "x = " & XValue & ","
                 lblx14.Visible = True
             End If
         End If
         If count = 15 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion15.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion15.Font = New Font(lblQuestion15.Font.Name, CurrentSize, lblQuestion15.Font.Style)
@@ -853,13 +853,13 @@ Again:
             If ShowPower = 1 Then
                 lbltwo15.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx15.Text = "x = " & XValue & ","
                 lblx15.Visible = True
             End If
         End If
         If count = 16 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion16.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion16.Font = New Font(lblQuestion16.Font.Name, CurrentSize, lblQuestion16.Font.Style)
@@ -868,19 +868,19 @@ Again:
             If ShowPower = 1 Then
                 lbltwo16.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx16.Text = "x = " & XValue & ","
                 lblx16.Visible = True
             End If
         End If
         If count = 17 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion17.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion17.Font = New Font(lblQuestion17.Font.Name, CurrentSize, lblQuestion17.Font.Style)
             End If
             lblQuestion17.Text = Question
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx17.Text = "x = " & XValue & ","
                 lblx17.Visible = True
             End If
@@ -890,7 +890,7 @@ Again:
         End If
         ' The last slot also stops the timer, so no further automatic calls follow.
         If count >= 18 Then
-            If z = 3 Then
+            If Topic = 3 Then
                 CurrentSize = lblQuestion18.Font.SizeInPoints
                 CurrentSize = CurrentSize - PercentageFontChange
                 lblQuestion18.Font = New Font(lblQuestion18.Font.Name, CurrentSize, lblQuestion18.Font.Style)
@@ -899,7 +899,7 @@ Again:
             If ShowPower = 1 Then
                 lbltwo18.Visible = True
             End If
-            If z = 1 Then
+            If Topic = 1 Then
                 lblx18.Text = "x = " & XValue & ","
                 lblx18.Visible = True
             End If
@@ -942,7 +942,7 @@ Again:
 
         ' The used mark is set only here, after success, so a failed draw never uses up an answer.
         ' Ans records answers in call order, indexed by slot.
-        L(x) = 1
+        Called(x) = 1
         Ans(count) = x
 
         ' A called answer is shown in red on the board.

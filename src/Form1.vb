@@ -117,19 +117,19 @@ Partial Public Class Form1
     Friend WithEvents lblSquared4 As Label
     Friend WithEvents chkPercentage As CheckBox
 
-    Private R As Decimal
+    Private FormNumber As Decimal
     Private A, B, C, D As Integer
     Private w, x, y As Decimal
-    Private z As Integer
+    Private Topic As Integer
     Private Success As Integer
     Private MinSize As Integer
     ''' <summary>
     ''' No As clause, so the elements are Object and this line compiles only with Option Strict Off.
     ''' The bound 18 gives nineteen slots, 0 through 18, so numbering from 1 to 18 needs no offset.
     ''' </summary>
-    Private L(18)
+    Private Called(18)
     ''' <summary>
-    ''' Has the same 0 to 18 bounds as L.
+    ''' Has the same 0 to 18 bounds as Called.
     ''' </summary>
     Private Ans(18) ' Answers
     Private count As Integer
